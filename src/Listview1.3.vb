@@ -2,18 +2,18 @@ Partial Public Class Listview1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Shows the chosen folder's path as the only item in TextBox4; a cancelled dialog leaves the
+    ''' Shows the chosen folder's path as the only item in FolderList; a cancelled dialog leaves the
     ''' list unchanged.
     ''' </summary>
-    Private Sub ChooseFolderAndList(ByVal e As Object, ByVal as1 As System.EventArgs)
+    Private Sub ChooseFolderAndList(ByVal e As Object, ByVal as1 As System.EventArgs) Handles DownloadButton.Click
         ' RootFolder limits the browse tree to Documents and its subfolders, so folders outside it
         ' cannot be picked here.
-        FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.Personal
-        Dim result As DialogResult = FolderBrowserDialog1.ShowDialog
+        FolderDialog.RootFolder = Environment.SpecialFolder.Personal
+        Dim result As DialogResult = FolderDialog.ShowDialog
         If result = Windows.Forms.DialogResult.OK Then
             ' Clearing first keeps exactly one entry, the latest path.
-            TextBox4.Items.Clear()
-            TextBox4.Items.Add(FolderBrowserDialog1.SelectedPath.ToString)
+            FolderList.Items.Clear()
+            FolderList.Items.Add(FolderDialog.SelectedPath.ToString)
         End If
     End Sub
 

@@ -6,8 +6,8 @@ Partial Public Class Listview1
 
     'starts the convert if everything is legit
     '*************************************************************
-    Private Sub BuildOutputFiles(sender As Object, e As System.EventArgs)
-        STARTBUTTON.Enabled = False
+    Private Sub BuildOutputFiles(sender As Object, e As System.EventArgs) Handles RefreshButton.Click
+        RefreshButton.Enabled = False
 
         ' Top and Bottom are file numbers for the VB FileOpen API. Top is the video being read,
         ' and later the log. Bottom is the script being written, and later the settings file. Each
@@ -23,7 +23,7 @@ Partial Public Class Listview1
         Dim tagname As String = "head" 'constant tag used to confirm start of script
         Dim j As Long = 0 'used in several places for streams position
         ' This is the last index, not the count, so every loop below runs 0 To tcount inclusive.
-        Dim tcount As Short = Listview1.Items.Count - 1 'number of files to convert
+        Dim tcount As Short = FileList.Items.Count - 1 'number of files to convert
         Dim sample(tcount) As Double
         Dim spf(tcount) As Double
         Dim spfsum As Double = 0.0
@@ -60,33 +60,33 @@ Partial Public Class Listview1
         Dim temp As String
 
         'begins avs script here********************************************************************
-        If tcount > 4 And GetInfoLabel.Text = "MP4" Then
+        If tcount > 4 And SetInfoLabel.Text = "MP4" Then
             ' For MP4 input only indices 0 to 4 are processed. Files after the fifth are left out
             ' of the scripts and the progress count.
             tcount = 4
         End If
 
-        If Listview1.Items.Count > 0 Then
+        If FileList.Items.Count > 0 Then
 
-            If GetFileList.Items.Count = 0 Then
+            If SetFileList.Items.Count = 0 Then
                 MsgBox("Run Avisynth has no files--start over", MsgBoxStyle.Critical, "Error")
-                MainTabs.SelectTab(tbpage_convert)
-            ElseIf GetResultList.Items.Count = 0 Then
+                MainTabs.SelectTab(NotesTab)
+            ElseIf SetResultList.Items.Count = 0 Then
                 MsgBox("AVCHD Files box has no files--start over", MsgBoxStyle.Critical, "Error")
-                MainTabs.SelectTab(tbpage_convert)
-            ElseIf m2tsbox.Items.Count = 0 Then
+                MainTabs.SelectTab(NotesTab)
+            ElseIf FolderList.Items.Count = 0 Then
                 MsgBox("m2ts box has no files--start over", MsgBoxStyle.Critical, "Error")
             Else
 
                 'creates the output folder if needed
-                If Not Directory.Exists(m2tsbox.Items(0)) Then
-                    Directory.CreateDirectory(m2tsbox.Items(0))
+                If Not Directory.Exists(FolderList.Items(0)) Then
+                    Directory.CreateDirectory(FolderList.Items(0))
                 End If
 
                 'Code below checks for enough diskspace to convert files
                 '******************************************************************************
                 For count = 0 To tcount
-                    avchdfile = Listview1.Items(count)
+                    avchdfile = FileList.Items(count)
                     ' flelen keeps each input size. The progress loop later uses it to tell when
                     ' an output has caught up with its input.
                     flelen(count) = FileLen(avchdfile)
@@ -99,29 +99,29 @@ Partial Public Class Listview1
                 Else
 
                     'opening the avs script file with name CHDScript.txt for writing
-                    script = GetProgramList.Items(0)
+                    script = SetProgramList.Items(0)
                     ' OpenMode.Output replaces any CHDScript.txt left from an earlier run.
                     FileOpen(Bottom, script & "\CHDScript.txt", OpenMode.Output)
 
-                    GetStatusLabel.Text = "Creating Progress bar"
-                    GetStatusLabel.Visible = True
+                    SetStatusLabel.Text = "Creating Progress bar"
+                    SetStatusLabel.Visible = True
 
                     'finds information for each file loaded in box and writes it to CHDScript.txt
                     For ad = 0 To tcount
-                        avchdfile = Listview1.Items(ad)
+                        avchdfile = FileList.Items(ad)
                         ' Print adds no line break, unlike PrintLine, so consecutive Print calls
                         ' run together in the file. Any separator has to be part of the printed
                         ' text.
-                        Print(Bottom, Chr(34) & GetFileList.Items(0) & Chr(34))
+                        Print(Bottom, Chr(34) & SetFileList.Items(0) & Chr(34))
 
                         'writes frame rate to script
                         '**************************************************************************************************
-                        value = GetDelayNumeric.Value / 1000
+                        value = SetDelayNumeric.Value / 1000
                         value = "FPS=" & value
 
-                        Print(Bottom, "Import(" & value & "," & Chr(34) & Listview1.Items(ad) & Chr(34))
+                        Print(Bottom, "Import(" & value & "," & Chr(34) & FileList.Items(ad) & Chr(34))
 
-                        Print(Bottom, "FN=" & Chr(34) & Listview1.Items(ad) & Chr(34))
+                        Print(Bottom, "FN=" & Chr(34) & FileList.Items(ad) & Chr(34))
 
                         'prints constant string expander to the script
                         Print(Bottom, "SE = " & Chr(34) & "%" & Chr(34))
@@ -204,9 +204,9 @@ Partial Public Class Listview1
                         ReadHex(Top, B, value, j)
                         timescale = CInt("&H" & value)
 
-                        ' With GetLinkLabel visible, files after index 5 use a fixed 25 instead of
+                        ' With SetLinkLabel visible, files after index 5 use a fixed 25 instead of
                         ' the header ratio.
-                        If ad > 5 And GetLinkLabel.Visible Then
+                        If ad > 5 And SetLinkLabel.Visible Then
                             tpf = 25
                         Else : tpf = sumpos / timescale
                         End If
@@ -245,14 +245,14 @@ Partial Public Class Listview1
                         spfsum = spf(ad) + spfsum
 
                         'prints keyframe text to script
-                        If ad > 5 And GetLinkLabel.Visible Then
+                        If ad > 5 And SetLinkLabel.Visible Then
                             Print(Bottom, "Keyframes=" & Chr(34) & Chr(34))
                         Else
                             If SortDescending.Checked Then
                                 Print(Bottom, "Keyframes=" & Chr(34) & Chr(34))
                             End If
 
-                            If GetModeRadio.Checked Then
+                            If SetModeRadio.Checked Then
                                 Print(Bottom, "Keyframes=" & Chr(34) & Chr(34))
                             End If
 
@@ -262,20 +262,20 @@ Partial Public Class Listview1
                         End If
 
                         ' These lines are written for the first six files, or for all files when
-                        ' GetLinkLabel is hidden. Otherwise "br" and "sr" are always written. Each
+                        ' SetLinkLabel is hidden. Otherwise "br" and "sr" are always written. Each
                         ' checked box writes its own line, so several Normalize entries can
                         ' appear.
-                        If Not GetLinkLabel.Visible Or ad <= 5 Then
+                        If Not SetLinkLabel.Visible Or ad <= 5 Then
 
-                            If CheckBox_convert_BR.Checked Then
+                            If OptionNone.Checked Then
                                 Print(Bottom, "Normalize=" & Chr(34) & "br" & Chr(34))
                             End If
 
-                            If CheckBox_convert_VR.Checked Then
+                            If OptionSelected.Checked Then
                                 Print(Bottom, "Normalize=" & Chr(34) & "vr" & Chr(34))
                             End If
 
-                            If CheckBox_convert_BV.Checked Then
+                            If OptionAll.Checked Then
                                 Print(Bottom, "Normalize=" & Chr(34) & "bv" & Chr(34))
                             End If
 
@@ -314,7 +314,7 @@ Partial Public Class Listview1
                             Print(Bottom, "Normalize=" & Chr(34) & "br" & Chr(34))
                         End If
 
-                        If Not GetLinkLabel.Visible Or ad <= 5 Then
+                        If Not SetLinkLabel.Visible Or ad <= 5 Then
                             If FilterThird.Checked Then
                                 Print(Bottom, "Normalize=" & Chr(34) & "sr" & Chr(34))
                             End If
@@ -336,7 +336,7 @@ Partial Public Class Listview1
                         ' The output folder and the input's base name form the .mp4 path that the
                         ' progress loop waits for later.
                         Print(Bottom, Chr(34) & script & "\")
-                        Print(Bottom, Path.GetFileNameWithoutExtension(Listview1.Items(ad)))
+                        Print(Bottom, Path.GetFileNameWithoutExtension(FileList.Items(ad)))
 
                         Print(Bottom, "Videofile=videofile")
 
@@ -352,9 +352,9 @@ Partial Public Class Listview1
                     Print(Bottom, "FileClose(%f)")
                     ' The first script is closed before the second is opened under the same file
                     ' number.
-                    Print(Bottom, Chr(34) & GetResultList.Items(0) & Chr(34) & StringLookup.ac(1682746257))
+                    Print(Bottom, Chr(34) & SetResultList.Items(0) & Chr(34) & StringLookup.ac(1682746257))
                     Print(Bottom, Chr(34) & script & StringLookup.ac(1682746345))
-                    Print(Bottom, Chr(34) & m2tsbox.Items(0) & Chr(34))
+                    Print(Bottom, Chr(34) & FolderList.Items(0) & Chr(34))
 
                     FileClose(Bottom)
                     '****************************************************
@@ -373,10 +373,10 @@ Partial Public Class Listview1
                         Print(Bottom, "audio=Eval" & _
                         Chr(34) & "$f; stereo detail" & Chr(34) & _
                         " \ Combine additional audio detail with f string")
-                        value = ViewGridFirstSpin.Value
+                        value = HeightSpin.Value
                         Print(Bottom, value)
                         Print(Bottom, StringLookup.ac(1682746236))
-                        value = ViewGridSecondSpin.Value
+                        value = WidthSpin.Value
                         Print(Bottom, value)
                     End If
 
@@ -384,18 +384,18 @@ Partial Public Class Listview1
                         Print(Bottom, "audio=Eval" & _
                         Chr(34) & "$f; quick look" & Chr(34) & _
                         " \ Combine additional audio detail with f string")
-                        value = ViewListSpin.Value
+                        value = OffsetSpin.Value
                         Print(Bottom, value)
                     End If
 
                     If ModeAlternate.Checked Then
                         Print(Bottom, StringLookup.ac(1682746192))
-                        value = AlternateSpin.Value
+                        value = LimitSpin.Value
                     End If
 
                     Print(Bottom, value)
                     Print(Bottom, StringLookup.ac(1682746040))
-                    value = ScriptValueSpin.Value
+                    value = DepthSpin.Value
                     Print(Bottom, value)
                     Print(Bottom, StringLookup.ac(1682745994))
                     Print(Bottom, StringLookup.ac(1682745986))
@@ -405,7 +405,7 @@ Partial Public Class Listview1
                     For fileindex = 0 To tcount
                         Print(Bottom, Chr(34))
                         Print(Bottom, script & "\")
-                        Print(Bottom, Path.GetFileNameWithoutExtension(Listview1.Items(fileindex)))
+                        Print(Bottom, Path.GetFileNameWithoutExtension(FileList.Items(fileindex)))
                         Print(Bottom, ".mp4")
                         If fileindex <> tcount Then
                             Print(Bottom, StringLookup.ac(1682746111))
@@ -417,11 +417,11 @@ Partial Public Class Listview1
                     ' tpf still holds the value from the last file processed.
                     Print(Bottom, StringLookup.ac(1682746056) & CStr(tpf) & StringLookup.ac(1682746077))
 
-                    If FirstScriptCheck.Checked Then
+                    If ShowHiddenCheck.Checked Then
                         Print(Bottom, StringLookup.ac(1682746068))
                     End If
 
-                    If SecondScriptCheck.Checked Then
+                    If ReadOnlyCheck.Checked Then
                         Print(Bottom, StringLookup.ac(1682745894))
                     End If
 
@@ -432,7 +432,7 @@ Partial Public Class Listview1
                     For fileindex = 0 To tcount
                         Print(Bottom, Chr(34))
                         Print(Bottom, script & "\")
-                        Print(Bottom, Path.GetFileNameWithoutExtension(Listview1.Items(fileindex)))
+                        Print(Bottom, Path.GetFileNameWithoutExtension(FileList.Items(fileindex)))
                         Print(Bottom, ".mp4")
                         If fileindex <> tcount Then
                             Print(Bottom, StringLookup.ac(1682746111))
@@ -444,17 +444,17 @@ Partial Public Class Listview1
                     Print(Bottom, StringLookup.ac(1682745964))
                     FileClose(Bottom)
 
-                    GetStatusLabel.Text = "Creating Progress bar"
+                    SetStatusLabel.Text = "Creating Progress bar"
 
-                    'runs the two scripts
+                    'runs the Frameserver 1 program on the two scripts
                     '**************************************************************
-                    Shell(Chr(34) & script & "\CHDScript.txt" & Chr(34) & " & " & _
+                    Shell(Chr(34) & SetFileList.Items(0) & Chr(34) & " " & Chr(34) & script & "\CHDScript.txt" & Chr(34) & " " & _
                           Chr(34) & script & "\CHDScript_second.txt" & Chr(34), AppWinStyle.Hide, False)
 
                     progress = 0
                     'starts the progress bar
-                    ProgressBar1.Value = 0
-                    ProgressBar1.Visible = True
+                    SetLoadProgress.Value = 0
+                    SetLoadProgress.Visible = True
 
                     'adds up the sample count of all files
                     For xx = 0 To tcount
@@ -475,7 +475,7 @@ Partial Public Class Listview1
                     For x = 0 To tcount
 
                         avchdfile = script & "\" & _
-                               Path.GetFileNameWithoutExtension(Listview1.Items(x)) & _
+                               Path.GetFileNameWithoutExtension(FileList.Items(x)) & _
                                ".mp4"
 
                         'this waits for the output file to come on line--delays occur on a network wire
@@ -512,7 +512,7 @@ Partial Public Class Listview1
                             ' second at 50 give 50 * 150 / 200 = 37.5. The Byte conversion rounds
                             ' this to 38.
                             percentdone = (50 * (bytesdone + allbytes)) / progress
-                            ProgressBar1.Value = percentdone
+                            SetLoadProgress.Value = percentdone
                         Loop
 
                         ' allbytes adds each finished file's full weight, so the next file starts
@@ -520,7 +520,7 @@ Partial Public Class Listview1
                         allbytes = allbytes + sample(x)
                     Next
 
-                    GetStatusLabel.Text = "Running Script"
+                    SetStatusLabel.Text = "Running Script"
 
                     'reads the percentage complete from the log file
                     fincheck = False
@@ -551,9 +551,9 @@ Partial Public Class Listview1
                                     ' 0 percent maps to 49 and 100 percent maps to 99. The bar is
                                     ' set to 100 after the loops.
                                     percentdone = 50 * bytesdonemax / 100 + 49
-                                    ProgressBar1.Value = percentdone
+                                    SetLoadProgress.Value = percentdone
                                     If bytesdonemax = 100 Then
-                                        GetStatusLabel.Text = "Almost Done"
+                                        SetStatusLabel.Text = "Almost Done"
                                     End If
                                 End If
                             End If
@@ -566,48 +566,48 @@ Partial Public Class Listview1
                         End If
                     Loop
 
-                    If GetLogCheck.Checked Then
-                        GetStatusLabel.Text = "Deleting Indexes"
+                    If SetLogCheck.Checked Then
+                        SetStatusLabel.Text = "Deleting Indexes"
 
                         For q = 0 To tcount
                             ' The .mp4 files in the script folder are deleted permanently and skip
                             ' the recycle bin.
                             My.Computer.FileSystem.DeleteFile(script & "\" _
-                            & Path.GetFileNameWithoutExtension(Listview1.Items(q)) _
+                            & Path.GetFileNameWithoutExtension(FileList.Items(q)) _
                             & ".mp4", UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
                         Next
                     End If
 
                     'cleanup section--deletes temporary folders
-                    If GetShowHiddenCheck.Checked Then
+                    If SetShowHiddenCheck.Checked Then
 
                         ' Directory.Delete without the recursive flag removes only an empty
                         ' folder. It throws IOException if the folder has contents.
-                        If Directory.Exists(m2tsbox.Items(0) & "\indexout") Then
-                            Directory.Delete(m2tsbox.Items(0) & "\indexout")
+                        If Directory.Exists(FolderList.Items(0) & "\indexout") Then
+                            Directory.Delete(FolderList.Items(0) & "\indexout")
                         End If
 
-                        If Directory.Exists(m2tsbox.Items(0) & "\_AVCHD") Then
-                            Directory.Delete(m2tsbox.Items(0) & "\_AVCHD")
+                        If Directory.Exists(FolderList.Items(0) & "\_AVCHD") Then
+                            Directory.Delete(FolderList.Items(0) & "\_AVCHD")
                         End If
 
-                        If Directory.Exists(m2tsbox.Items(0) & "\_audio") Then
-                            Directory.Delete(m2tsbox.Items(0) & "\_audio")
+                        If Directory.Exists(FolderList.Items(0) & "\_audio") Then
+                            Directory.Delete(FolderList.Items(0) & "\_audio")
                         End If
 
-                        If Directory.Exists(m2tsbox.Items(0) & "\_other") Then
-                            Directory.Delete(m2tsbox.Items(0) & "\_other")
+                        If Directory.Exists(FolderList.Items(0) & "\_other") Then
+                            Directory.Delete(FolderList.Items(0) & "\_other")
                         End If
 
-                        If Directory.Exists(m2tsbox.Items(0) & "\_video") Then
-                            Directory.Delete(m2tsbox.Items(0) & "\_video")
+                        If Directory.Exists(FolderList.Items(0) & "\_video") Then
+                            Directory.Delete(FolderList.Items(0) & "\_video")
                         End If
 
                     End If
 
                     fend = Now
-                    ProgressBar1.Value = 100
-                    GetStatusLabel.Text = "Finished!!"
+                    SetLoadProgress.Value = 100
+                    SetStatusLabel.Text = "Finished!!"
 
                     'times the process
                     runtime = fend - fstart
@@ -621,7 +621,7 @@ Partial Public Class Listview1
                     mintext = Mid(summary, 4, 2)
                     summary = Strings.Right(summary, 2)
 
-                    If GetAutoStartCheck.Checked Then My.Computer.Audio.Play(ProgDir & _
+                    If SetAutoStartCheck.Checked Then My.Computer.Audio.Play(ProgDir & _
                                                                              "\START.WAV", AudioPlayMode.Background)
 
                     '   Display Information
@@ -629,13 +629,13 @@ Partial Public Class Listview1
                            " minutes and " & summary & " seconds", _
                            MsgBoxStyle.Information, "Transscode Time:")
 
-                    ProgressBar1.Value = 0
-                    ProgressBar1.Visible = False
+                    SetLoadProgress.Value = 0
+                    SetLoadProgress.Visible = False
                     ' The file list is cleared only after a completed run. Validation failures
                     ' keep it.
-                    Listview1.Items.Clear()
-                    GetStatusLabel.Text = String.Empty
-                    GetStatusLabel.Visible = False
+                    FileList.Items.Clear()
+                    SetStatusLabel.Text = String.Empty
+                    SetStatusLabel.Visible = False
 
                     'writes values for future runs to the file
                     'thus saving the current set of changes between runs
@@ -643,17 +643,17 @@ Partial Public Class Listview1
                     mintext = Application.LocalUserAppDataPath
                     ' LocalUserAppDataPath ends in a version folder. Dropping that last segment
                     ' keeps the settings file in the same place across versions.
-                    sumpos = mintext.LastIndexOf("\")
+                    sumpos = mintext.LastIndexOf(Path.DirectorySeparatorChar)
                     summary = Strings.Left(mintext, sumpos)
                     FileOpen(Bottom, summary & "\EvnoNiaonHomeDefault.txt", _
                              OpenMode.Output, OpenAccess.Write, OpenShare.LockWrite)
 
                     ' One line per box in this fixed order. Whatever loads these values must read
                     ' them in the same order.
-                    PrintLine(Bottom, m2tsbox.Items(0))
-                    PrintLine(Bottom, GetFileList.Items(0))
-                    PrintLine(Bottom, GetResultList.Items(0))
-                    PrintLine(Bottom, GetProgramList.Items(0))
+                    PrintLine(Bottom, FolderList.Items(0))
+                    PrintLine(Bottom, SetFileList.Items(0))
+                    PrintLine(Bottom, SetResultList.Items(0))
+                    PrintLine(Bottom, SetProgramList.Items(0))
                     FileClose(Bottom)
                 End If
             End If
@@ -663,7 +663,7 @@ Partial Public Class Listview1
 
         ' The button is re-enabled on every path that returns normally, including the error
         ' message paths above.
-        STARTBUTTON.Enabled = True
+        RefreshButton.Enabled = True
     End Sub
 
 End Class

@@ -62,29 +62,59 @@ Partial Public Class Listview1
     End Sub
     Private Sub NoOpHandler4(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub BrowseFileForFirstList(ByVal sender As Object, ByVal e As System.EventArgs)
-        OpenFileDialog1.Filter = "Executable Files (*.exe) | *.exe"
-        OpenFileDialog1.InitialDirectory = ProgDir
-        OpenFileDialog1.Multiselect = False
+    Private Sub BrowseFileForFirstList(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetAddButton.Click
+        FileDialog.Filter = "Executable Files (*.exe) | *.exe"
+        FileDialog.InitialDirectory = ProgDir
+        FileDialog.Multiselect = False
         ' Cancel leaves the list unchanged; OK replaces its contents, so it holds at most one
         ' path.
-        If OpenFileDialog1.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
-        GetFileList.Items.Clear()
-        GetFileList.Items.Add(OpenFileDialog1.FileName)
+        If FileDialog.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        SetFileList.Items.Clear()
+        SetFileList.Items.Add(FileDialog.FileName)
     End Sub
-    Private Sub BrowseFileForSecondList(ByVal sender As Object, ByVal e As System.EventArgs)
-        OpenFileDialog1.Filter = "Executable Files (*.png) | *.png"
-        OpenFileDialog1.InitialDirectory = ProgDir
-        OpenFileDialog1.Multiselect = False
-        If OpenFileDialog1.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
-        GetResultList.Items.Clear()
-        GetResultList.Items.Add(OpenFileDialog1.FileName)
+    Private Sub BrowseFileForSecondList(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetRemoveButton.Click
+        FileDialog.Filter = "Executable Files (*.png) | *.png"
+        FileDialog.InitialDirectory = ProgDir
+        FileDialog.Multiselect = False
+        If FileDialog.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        SetResultList.Items.Clear()
+        SetResultList.Items.Add(FileDialog.FileName)
     End Sub
-    Private Sub BrowseFolder(ByVal sender As Object, ByVal e As System.EventArgs)
-        FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.LocalApplicationData
-        If FolderBrowserDialog1.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
-        GetProgramList.Items.Clear()
-        GetProgramList.Items.Add(FolderBrowserDialog1.SelectedPath.ToString)
+    Private Sub BrowseFolder(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetClearButton.Click
+        FolderDialog.RootFolder = Environment.SpecialFolder.LocalApplicationData
+        If FolderDialog.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        SetProgramList.Items.Clear()
+        SetProgramList.Items.Add(FolderDialog.SelectedPath.ToString)
+    End Sub
+    Private Sub AddFilesToList(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearButton.Click, UploadButton.Click
+        FileDialog.Filter = "All Files (*.*)|*.*"
+        FileDialog.Multiselect = True
+        If FileDialog.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        FileList.Items.AddRange(FileDialog.FileNames)
+    End Sub
+    Private Sub AddFolderToList(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveItemButton.Click
+        If FolderDialog.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        FileList.Items.AddRange(IO.Directory.GetFiles(FolderDialog.SelectedPath))
+    End Sub
+    Private Sub RemoveSelectedClip(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+        If FileList.SelectedIndex < 0 Then Exit Sub
+        FileList.Items.RemoveAt(FileList.SelectedIndex)
+    End Sub
+    Private Sub ClearClipList(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddItemButton.Click
+        FileList.Items.Clear()
+    End Sub
+    ''' <summary>
+    ''' Reads back the paths that BuildOutputFiles saved, one line each, in the order it wrote them.
+    ''' </summary>
+    Private Sub LoadSavedPaths(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim saved As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.LocalUserAppDataPath), "EvnoNiaonHomeDefault.txt")
+        If Not IO.File.Exists(saved) Then Exit Sub
+        Dim lines() As String = IO.File.ReadAllLines(saved)
+        Dim lists() As ListBox = {FolderList, SetFileList, SetResultList, SetProgramList}
+        For index = 0 To lists.Length - 1
+            lists(index).Items.Clear()
+            lists(index).Items.Add(lines(index))
+        Next
     End Sub
     Private Sub NoOpHandler5(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
@@ -98,12 +128,12 @@ Partial Public Class Listview1
     ''' </summary>
     Private Sub WaitSeconds(ByRef StalledTime As Double)
         If StalledTime < 0 Then
-            GetRefreshTimer.Interval = CInt(StalledTime * 1000)
+            SetRefreshTimer.Interval = CInt(StalledTime * 1000)
             StalledTime = 1
         Else
-            GetRefreshTimer.Interval = 1000
+            SetRefreshTimer.Interval = 1000
         End If
-        GetRefreshTimer.Start()
+        SetRefreshTimer.Start()
 
         While Not StalledTime < 1
             ' The WinForms timer ticks on this thread, so without DoEvents the loop would never
@@ -115,9 +145,9 @@ Partial Public Class Listview1
     ''' With StallTime 3 and a 1000 ms interval, three ticks bring it to 0 after about three
     ''' seconds; the next tick stops the timer.
     ''' </summary>
-    Private Sub OnStallTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnStallTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles SetRefreshTimer.Tick
         If StallTime = 0 Then
-            GetRefreshTimer.Stop()
+            SetRefreshTimer.Stop()
         Else
             StallTime -= 1
         End If
@@ -140,34 +170,34 @@ Partial Public Class Listview1
     End Sub
     Private Sub NoOpHandler16(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
-    Private Sub SaveToRegistry(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveToRegistry(ByVal sender As Object, ByVal e As EventArgs) Handles SetApplyButton.Click
         Dim KeyNum As String = String.Empty
         Dim KN As String
         Dim KV As Byte
         Dim Count As Integer
         ' An empty key shows a message and writes nothing.
-        If Len(GetSerialTextBox.Text) = 0 Then
+        If Len(SetSerialTextBox.Text) = 0 Then
             MsgBox("Enter key to activate", vbExclamation, "Error")
             Exit Sub
         End If
         ' End stops the process at once, so nothing is saved while a debugger is attached.
         If Debugger.IsAttached Then End
-        For Count = 1 To Len(GetSerialTextBox.Text) Step 2
-            If Count + 1 > Len(GetSerialTextBox.Text) Then
+        For Count = 1 To Len(SetSerialTextBox.Text) Step 2
+            If Count + 1 > Len(SetSerialTextBox.Text) Then
                 KN = "0"
             Else
-                KN = Mid(GetSerialTextBox.Text, Count + 1, 1)
+                KN = Mid(SetSerialTextBox.Text, Count + 1, 1)
             End If
             ' Each character must be a hex digit, or this conversion throws before the key is
             ' written.
-            KV = "&H" & KN & Mid(GetSerialTextBox.Text, Count, 1)
+            KV = "&H" & KN & Mid(SetSerialTextBox.Text, Count, 1)
             KV = KV << (KV And 7)
             KV = (Count * 2) Xor KV
             KV = KV >> (KV And 7)
             KeyNum = KeyNum & KV.ToString
         Next
         ' End after saving closes the application.
-        My.Computer.Registry.SetValue("Software\EvnoNiae AVCHD", "Key", GetSerialTextBox.Text)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\EvnoNiae AVCHD", "Key", SetSerialTextBox.Text)
         End
     End Sub
     Private Sub NoOpHandler17(ByVal sender As Object, ByVal e As EventArgs)
