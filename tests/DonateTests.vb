@@ -1,7 +1,7 @@
 Public Class DonateTests
 
     <Fact>
-    Public Sub DonateWithAnEmptyKeyAsksForOneAndStoresNothing()
+    Public Sub DonateWithAnEmptyKeyAsksForOneAndKeepsTheProgramOpen()
         Using window As New Listview1, answers As New DialogAnswers
             window.Show()
             Click(window, window.SetApplyButton)
