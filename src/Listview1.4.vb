@@ -109,22 +109,21 @@ Partial Public Class Listview1
                     'finds information for each file loaded in box and writes it to CHDScript.txt
                     For ad = 0 To tcount
                         avchdfile = FileList.Items(ad)
-                        ' Print adds no line break, unlike PrintLine, so consecutive Print calls
-                        ' run together in the file. Any separator has to be part of the printed
-                        ' text.
-                        Print(Bottom, Chr(34) & SetFileList.Items(0) & Chr(34))
+                        ' PrintLine ends each statement with a line break. Print adds none, so
+                        ' the next call continues its line.
+                        PrintLine(Bottom, Chr(34) & SetFileList.Items(0) & Chr(34))
 
                         'writes frame rate to script
                         '**************************************************************************************************
                         value = SetDelayNumeric.Value / 1000
                         value = "FPS=" & value
 
-                        Print(Bottom, "Import(" & value & "," & Chr(34) & FileList.Items(ad) & Chr(34))
+                        PrintLine(Bottom, "Import(" & value & "," & Chr(34) & FileList.Items(ad) & Chr(34))
 
-                        Print(Bottom, "FN=" & Chr(34) & FileList.Items(ad) & Chr(34))
+                        PrintLine(Bottom, "FN=" & Chr(34) & FileList.Items(ad) & Chr(34))
 
                         'prints constant string expander to the script
-                        Print(Bottom, "SE = " & Chr(34) & "%" & Chr(34))
+                        PrintLine(Bottom, "SE = " & Chr(34) & "%" & Chr(34))
 
                         'finds number of samples and time per frame in the file
                         '*****************************************************************************************
@@ -236,9 +235,9 @@ Partial Public Class Listview1
                         spf(ad) = keyframes / tpf
 
                         'writes actual number of keyframes in AVCHD file
-                        Print(Bottom, "keyframecount=" & Chr(34) & CStr(keyframes))
+                        PrintLine(Bottom, "keyframecount=" & Chr(34) & CStr(keyframes))
 
-                        Print(Bottom, "EXIST(FN,""%.ffindex"") ? NOP : " & _
+                        PrintLine(Bottom, "EXIST(FN,""%.ffindex"") ? NOP : " & _
                               Chr(34) & "" & Chr(34) & "(FN " & _
                               " — *.mp4)")
 
@@ -246,18 +245,18 @@ Partial Public Class Listview1
 
                         'prints keyframe text to script
                         If ad > 5 And SetLinkLabel.Visible Then
-                            Print(Bottom, "Keyframes=" & Chr(34) & Chr(34))
+                            PrintLine(Bottom, "Keyframes=" & Chr(34) & Chr(34))
                         Else
                             If SortDescending.Checked Then
-                                Print(Bottom, "Keyframes=" & Chr(34) & Chr(34))
+                                PrintLine(Bottom, "Keyframes=" & Chr(34) & Chr(34))
                             End If
 
                             If SetModeRadio.Checked Then
-                                Print(Bottom, "Keyframes=" & Chr(34) & Chr(34))
+                                PrintLine(Bottom, "Keyframes=" & Chr(34) & Chr(34))
                             End If
 
                             If SortAscending.Checked Then
-                                Print(Bottom, "Keyframes=" & Chr(34) & Chr(34))
+                                PrintLine(Bottom, "Keyframes=" & Chr(34) & Chr(34))
                             End If
                         End If
 
@@ -268,79 +267,79 @@ Partial Public Class Listview1
                         If Not SetLinkLabel.Visible Or ad <= 5 Then
 
                             If OptionNone.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "br" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "br" & Chr(34))
                             End If
 
                             If OptionSelected.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "vr" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "vr" & Chr(34))
                             End If
 
                             If OptionAll.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "bv" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "bv" & Chr(34))
                             End If
 
                             If OptionFavorite.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "er" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "er" & Chr(34))
                             End If
 
                             If OptionRecent.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "wv" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "wv" & Chr(34))
                             End If
 
                             If OptionShared.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "wr" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "wr" & Chr(34))
                             End If
 
                             If OptionArchive.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "bc2" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "bc2" & Chr(34))
                             End If
 
                             If OptionTemp.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "bc" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "bc" & Chr(34))
                             End If
 
                             If OptionRemote.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "vc2" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "vc2" & Chr(34))
                             End If
 
                             If OptionLocal.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "vc" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "vc" & Chr(34))
                             End If
 
                             If OptionCustom.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "ec2" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "ec2" & Chr(34))
                             End If
                         Else
-                            Print(Bottom, "Normalize=" & Chr(34) & "br" & Chr(34))
+                            PrintLine(Bottom, "Normalize=" & Chr(34) & "br" & Chr(34))
                         End If
 
                         If Not SetLinkLabel.Visible Or ad <= 5 Then
                             If FilterThird.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "sr" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "sr" & Chr(34))
                             End If
 
                             If FilterSecond.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "sv" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "sv" & Chr(34))
                             End If
 
                             If FilterFirst.Checked Then
-                                Print(Bottom, "Normalize=" & Chr(34) & "sc" & Chr(34))
+                                PrintLine(Bottom, "Normalize=" & Chr(34) & "sc" & Chr(34))
                             End If
                         Else
-                            Print(Bottom, "Normalize=" & Chr(34) & "sr" & Chr(34))
+                            PrintLine(Bottom, "Normalize=" & Chr(34) & "sr" & Chr(34))
                         End If
 
                         'writes the overscan =off string
-                        Print(Bottom, "Normalize=" & Chr(34) & "o" & Chr(34))
+                        PrintLine(Bottom, "Normalize=" & Chr(34) & "o" & Chr(34))
 
                         ' The output folder and the input's base name form the .mp4 path that the
                         ' progress loop waits for later.
                         Print(Bottom, Chr(34) & script & "\")
-                        Print(Bottom, Path.GetFileNameWithoutExtension(FileList.Items(ad)))
+                        PrintLine(Bottom, Path.GetFileNameWithoutExtension(FileList.Items(ad)))
 
-                        Print(Bottom, "Videofile=videofile")
+                        PrintLine(Bottom, "Videofile=videofile")
 
-                        Print(Bottom, "FileClose(%f)")
+                        PrintLine(Bottom, "FileClose(%f)")
 
                         ' The input is closed per file, so Top is free to be opened again for the
                         ' next file.
@@ -349,7 +348,7 @@ Partial Public Class Listview1
                     Next 'moving on to next file in list
 
                     'Writes final part of the avsscript to file
-                    Print(Bottom, "FileClose(%f)")
+                    PrintLine(Bottom, "FileClose(%f)")
                     ' The first script is closed before the second is opened under the same file
                     ' number.
                     Print(Bottom, Chr(34) & SetResultList.Items(0) & Chr(34) & StringLookup.ac(1682746257))
@@ -362,10 +361,10 @@ Partial Public Class Listview1
                     'this next part writes the second script
                     '***************************************************
                     FileOpen(Bottom, script & "\CHDScript_second.txt", OpenMode.Output)
-                    Print(Bottom, "j=0")
+                    PrintLine(Bottom, "j=0")
 
                     If ViewDetails.Checked Then
-                        Print(Bottom, "#audio=Eval" & _
+                        PrintLine(Bottom, "#audio=Eval" & _
                         Chr(34) & "$f; FrameAndAudioDetailToFile" & Chr(34))
                     End If
 
@@ -538,7 +537,7 @@ Partial Public Class Listview1
                         Do While (Not (EOF(Top)) And Not (fincheck))
                             Application.DoEvents()
                             temp = LineInput(Top)
-                            If Strings.Left(temp, 12) = "Videofile =" Then fincheck = True
+                            If Strings.Left(temp, 11) = "Videofile =" Then fincheck = True
                             pos = temp.IndexOf("percent complete")
 
                             If pos <> -1 Then
@@ -559,8 +558,8 @@ Partial Public Class Listview1
                             End If
                         Loop
 
-                        ' this code closes the file if it finishes
-                        If EOF(Top) Then
+                        ' this code closes the file at its end or at the finish line
+                        If EOF(Top) Or fincheck Then
                             FileClose(Top)
                             progresscheck = bytesdonemax
                         End If
@@ -581,26 +580,25 @@ Partial Public Class Listview1
                     'cleanup section--deletes temporary folders
                     If SetShowHiddenCheck.Checked Then
 
-                        ' Directory.Delete without the recursive flag removes only an empty
-                        ' folder. It throws IOException if the folder has contents.
+                        ' Each folder is deleted with its contents.
                         If Directory.Exists(FolderList.Items(0) & "\indexout") Then
-                            Directory.Delete(FolderList.Items(0) & "\indexout")
+                            Directory.Delete(FolderList.Items(0) & "\indexout", True)
                         End If
 
                         If Directory.Exists(FolderList.Items(0) & "\_AVCHD") Then
-                            Directory.Delete(FolderList.Items(0) & "\_AVCHD")
+                            Directory.Delete(FolderList.Items(0) & "\_AVCHD", True)
                         End If
 
                         If Directory.Exists(FolderList.Items(0) & "\_audio") Then
-                            Directory.Delete(FolderList.Items(0) & "\_audio")
+                            Directory.Delete(FolderList.Items(0) & "\_audio", True)
                         End If
 
                         If Directory.Exists(FolderList.Items(0) & "\_other") Then
-                            Directory.Delete(FolderList.Items(0) & "\_other")
+                            Directory.Delete(FolderList.Items(0) & "\_other", True)
                         End If
 
                         If Directory.Exists(FolderList.Items(0) & "\_video") Then
-                            Directory.Delete(FolderList.Items(0) & "\_video")
+                            Directory.Delete(FolderList.Items(0) & "\_video", True)
                         End If
 
                     End If

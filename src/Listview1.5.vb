@@ -127,7 +127,7 @@ Partial Public Class Listview1
     ''' StallTime, so waiting ends only for that field.
     ''' </summary>
     Private Sub WaitSeconds(ByRef StalledTime As Double)
-        If StalledTime < 0 Then
+        If StalledTime < 1 Then
             SetRefreshTimer.Interval = CInt(StalledTime * 1000)
             StalledTime = 1
         Else

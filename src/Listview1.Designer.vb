@@ -329,11 +329,11 @@ Partial Class Listview1
         'SetDelayNumeric
         '
         Me.SetDelayNumeric.Location = New System.Drawing.Point(207, 100)
-        Me.SetDelayNumeric.Maximum = New Decimal(New Integer() {500, 0, 0, 0})
+        Me.SetDelayNumeric.Maximum = New Decimal(New Integer() {12000, 0, 0, 0})
         Me.SetDelayNumeric.Name = "NumericUpDown2"
         Me.SetDelayNumeric.Size = New System.Drawing.Size(52, 20)
         Me.SetDelayNumeric.TabIndex = 5
-        Me.SetDelayNumeric.Value = New Decimal(New Integer() {40, 0, 0, 0})
+        Me.SetDelayNumeric.Value = New Decimal(New Integer() {12000, 0, 0, 0})
         '
         'SetHintLabel
         '

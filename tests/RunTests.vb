@@ -39,19 +39,30 @@ Public Class RunTests
             window.SetFileList.Items.Add(paths(1))
             window.SetResultList.Items.Add(paths(2))
             window.SetProgramList.Items.Add(paths(3))
+            ' A leftover temporary folder with a file in it.
+            File.WriteAllText(Path.Combine(Directory.CreateDirectory(Path.Combine(paths(0), "indexout")).FullName, "index.d2v"), "")
             Try
                 Click(window, window.RefreshButton)
 
                 Assert.StartsWith("Transscode Time:: Transcode Time = 00 minutes and ", Assert.Single(answers.Messages))
-                Dim first As String = File.ReadAllText(Path.Combine(scripts, "CHDScript.txt"))
+                Assert.False(Directory.Exists(Path.Combine(paths(0), "indexout")))
+                ' Each statement stands on its own line.
+                Dim first() As String = File.ReadAllLines(Path.Combine(scripts, "CHDScript.txt"))
                 Assert.Contains("keyframecount=""260", first)
                 Assert.Contains("keyframecount=""120", first)
+                Assert.Equal("j=0", File.ReadLines(Path.Combine(scripts, "CHDScript_second.txt")).First())
                 ' The frame time is mvhd's timescale over mdia's, here from the last clip: 258 / 86.
                 Assert.Contains(StringLookup.ac(1682746056) & "3" & StringLookup.ac(1682746077), File.ReadAllText(Path.Combine(scripts, "CHDScript_second.txt")))
                 Assert.Contains("Videofile =", File.ReadAllText(Path.Combine(scripts, "head")))
                 Assert.False(File.Exists(Path.Combine(scripts, "first.mp4")) Or File.Exists(Path.Combine(scripts, "second.mp4")))
                 Assert.Empty(window.FileList.Items)
                 Assert.Equal(paths, File.ReadAllLines(SavedPaths))
+
+                ' The log's finish lines name their files, and the first is not its last line: the run
+                ' must still see it and close the log, so a second run can open its clip.
+                window.FileList.Items.Add(WriteClip("third.mp4", 1, 258, 2))
+                Click(window, window.RefreshButton)
+                Assert.Equal(2, answers.Messages.Count)
             Finally
                 File.Delete(SavedPaths)
             End Try

@@ -1,7 +1,7 @@
 ' Stand-in for the outside frameserver that the run starts with its two scripts. It can't encode:
 ' for each clip named FN="..." in the first script it copies the clip to the .mp4 path that the
 ' second script lists, and as it goes it writes the log "head" beside the scripts, which the run
-' reads for its progress and for the closing "Videofile =" line.
+' reads for its progress, and closes it with a "Videofile = ..." line for each file written.
 Module Frameserver
 
     Sub Main(ByVal args() As String)
@@ -13,7 +13,9 @@ Module Frameserver
             File.Copy(clips(index).Groups(1).Value, outputs(index).Groups(1).Value, True)
             File.AppendAllText(log, CStr(100 * (index + 1) \ clips.Count) & " percent complete" & Environment.NewLine)
         Next
-        File.AppendAllText(log, "Videofile =" & Environment.NewLine)
+        For index = 0 To clips.Count - 1
+            File.AppendAllText(log, "Videofile = " & outputs(index).Groups(1).Value & Environment.NewLine)
+        Next
     End Sub
 
 End Module
