@@ -235,7 +235,7 @@ Partial Public Class Listview1
                         spf(ad) = keyframes / tpf
 
                         'writes actual number of keyframes in AVCHD file
-                        PrintLine(Bottom, "keyframecount=" & Chr(34) & CStr(keyframes))
+                        PrintLine(Bottom, "keyframecount=" & Chr(34) & keyframes)
 
                         PrintLine(Bottom, "EXIST(FN,""%.ffindex"") ? NOP : " & _
                               Chr(34) & "" & Chr(34) & "(FN " & _
@@ -414,7 +414,7 @@ Partial Public Class Listview1
                     Next
 
                     ' tpf still holds the value from the last file processed.
-                    Print(Bottom, StringLookup.ac(1682746056) & CStr(tpf) & StringLookup.ac(1682746077))
+                    Print(Bottom, StringLookup.ac(1682746056) & tpf & StringLookup.ac(1682746077))
 
                     If ShowHiddenCheck.Checked Then
                         Print(Bottom, StringLookup.ac(1682746068))

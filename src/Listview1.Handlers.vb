@@ -84,7 +84,7 @@ Partial Public Class Listview1
         FolderDialog.RootFolder = Environment.SpecialFolder.LocalApplicationData
         If FolderDialog.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
         SetProgramList.Items.Clear()
-        SetProgramList.Items.Add(FolderDialog.SelectedPath.ToString)
+        SetProgramList.Items.Add(FolderDialog.SelectedPath)
     End Sub
     Private Sub AddFilesToList(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearButton.Click, UploadButton.Click
         FileDialog.Filter = "All Files (*.*)|*.*"

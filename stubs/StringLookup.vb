@@ -4,7 +4,7 @@
 Friend Module StringLookup
 
     Friend Function ac(ByVal number As Integer) As String
-        Return IO.Path.DirectorySeparatorChar & CStr(number)
+        Return IO.Path.DirectorySeparatorChar & number
     End Function
 
 End Module

@@ -11,7 +11,7 @@ Module Frameserver
         File.WriteAllText(log, String.Empty)
         For index = 0 To clips.Count - 1
             File.Copy(clips(index).Groups(1).Value, outputs(index).Groups(1).Value, True)
-            File.AppendAllText(log, CStr(100 * (index + 1) \ clips.Count) & " percent complete" & Environment.NewLine)
+            File.AppendAllText(log, 100 * (index + 1) \ clips.Count & " percent complete" & Environment.NewLine)
         Next
         For index = 0 To clips.Count - 1
             File.AppendAllText(log, "Videofile = " & outputs(index).Groups(1).Value & Environment.NewLine)
