@@ -9,29 +9,29 @@ Partial Public Class Listview1
     Private Sub BuildOutputFiles(sender As Object, e As System.EventArgs) Handles RefreshButton.Click
         RefreshButton.Enabled = False
 
-        ' Top and Bottom are file numbers for the VB FileOpen API. Top is the video being read,
-        ' and later the log. Bottom is the script being written, and later the settings file. Each
-        ' must be closed before its number is opened again.
-        Const Top As Byte = 1
-        Const Bottom As Byte = 2
+        ' InFile and OutFile are file numbers for the VB FileOpen API. InFile is the video being
+        ' read, and later the log. OutFile is the script being written, and later the settings
+        ' file. Each must be closed before its number is opened again.
+        Const InFile As Byte = 1
+        Const OutFile As Byte = 2
         Dim avchdfile As String = String.Empty
         Dim script As String = String.Empty
 
         Dim atom As String = String.Empty
         Dim value As String = String.Empty
 
-        Dim tagname As String = "head" 'constant tag used to confirm start of script
+        Dim logname As String = "head" 'the log that Frameserver 1 writes beside the scripts
         Dim j As Long = 0 'used in several places for streams position
-        ' This is the last index, not the count, so every loop below runs 0 To tcount inclusive.
-        Dim tcount As Short = FileList.Items.Count - 1 'number of files to convert
-        Dim sample(tcount) As Double
-        Dim spf(tcount) As Double
+        ' This is the last index, not the count, so every loop below runs 0 To lastindex inclusive.
+        Dim lastindex As Short = FileList.Items.Count - 1 'index of the last file to convert
+        Dim sample(lastindex) As Double
+        Dim spf(lastindex) As Double
         Dim spfsum As Double = 0.0
         Dim del As Long 'change in stream position when reading atoms
         Dim success As Boolean = False
         Dim fincheck As Boolean = False
         Dim flepos As Long = 0
-        Dim flelen(tcount) As Long
+        Dim flelen(lastindex) As Long
         Dim HD As IO.DriveInfo = My.Computer.FileSystem.GetDriveInfo(StringLookup.ac(1682741012))
         Dim tbytes As Long = 0
         Dim B As Byte
@@ -42,8 +42,8 @@ Partial Public Class Listview1
         Dim bytesdone As Integer
         Dim allbytes As Integer
         Dim percentdone As Byte
-        Dim bytesdonemax As Byte
-        Dim progresscheck As Byte
+        Dim logpercent As Byte
+        Dim lastpercent As Byte
         Dim progress As Integer
         Dim fstart As Date = Now
         Dim fend As Date
@@ -60,10 +60,10 @@ Partial Public Class Listview1
         Dim temp As String
 
         'begins avs script here********************************************************************
-        If tcount > 4 And SetInfoLabel.Text = "MP4" Then
+        If lastindex > 4 And SetInfoLabel.Text = "MP4" Then
             ' For MP4 input only indices 0 to 4 are processed. Files after the fifth are left out
             ' of the scripts and the progress count.
-            tcount = 4
+            lastindex = 4
         End If
 
         If FileList.Items.Count > 0 Then
@@ -85,7 +85,7 @@ Partial Public Class Listview1
 
                 'Code below checks for enough diskspace to convert files
                 '******************************************************************************
-                For count = 0 To tcount
+                For count = 0 To lastindex
                     avchdfile = FileList.Items(count)
                     ' flelen keeps each input size. The progress loop later uses it to tell when
                     ' an output has caught up with its input.
@@ -101,54 +101,54 @@ Partial Public Class Listview1
                     'opening the avs script file with name CHDScript.txt for writing
                     script = SetProgramList.Items(0)
                     ' OpenMode.Output replaces any CHDScript.txt left from an earlier run.
-                    FileOpen(Bottom, script & "\CHDScript.txt", OpenMode.Output)
+                    FileOpen(OutFile, script & "\CHDScript.txt", OpenMode.Output)
 
                     SetStatusLabel.Text = "Creating Progress bar"
                     SetStatusLabel.Visible = True
 
                     'finds information for each file loaded in box and writes it to CHDScript.txt
-                    For ad = 0 To tcount
+                    For ad = 0 To lastindex
                         avchdfile = FileList.Items(ad)
                         ' PrintLine ends each statement with a line break. Print adds none, so
                         ' the next call continues its line.
-                        PrintLine(Bottom, Chr(34) & SetFileList.Items(0) & Chr(34))
+                        PrintLine(OutFile, Chr(34) & SetFileList.Items(0) & Chr(34))
 
                         'writes frame rate to script
                         '**************************************************************************************************
                         value = SetDelayNumeric.Value / 1000
                         value = "FPS=" & value
 
-                        PrintLine(Bottom, "Import(" & value & "," & Chr(34) & FileList.Items(ad) & Chr(34))
+                        PrintLine(OutFile, "Import(" & value & "," & Chr(34) & FileList.Items(ad) & Chr(34))
 
-                        PrintLine(Bottom, "FN=" & Chr(34) & FileList.Items(ad) & Chr(34))
+                        PrintLine(OutFile, "FN=" & Chr(34) & FileList.Items(ad) & Chr(34))
 
                         'prints constant string expander to the script
-                        PrintLine(Bottom, "SE = " & Chr(34) & "%" & Chr(34))
+                        PrintLine(OutFile, "SE = " & Chr(34) & "%" & Chr(34))
 
                         'finds number of samples and time per frame in the file
                         '*****************************************************************************************
-                        FileOpen(Top, avchdfile, OpenMode.Binary, OpenAccess.Read, OpenShare.LockWrite)
+                        FileOpen(InFile, avchdfile, OpenMode.Binary, OpenAccess.Read, OpenShare.LockWrite)
 
                         j = 0 'used in several places for streams position
                         ' GetAtom reads the atom at j and returns its size in del. Adding del
                         ' moves j to the next sibling atom, and the loop only stops on the name
                         ' "moov".
-                        GetAtom(Top, B, atom, j, del)
+                        GetAtom(InFile, B, atom, j, del)
 
                         Do While atom <> "moov"
                             j = j + del
-                            GetAtom(Top, B, atom, j, del)
+                            GetAtom(InFile, B, atom, j, del)
                         Loop
                         ' flepos keeps the start of moov as the anchor for the next searches.
                         flepos = j
 
                         'the following lines of code read the size of the samples or frames from the header
                         j = j + 28
-                        ReadHex(Top, B, value, j)
+                        ReadHex(InFile, B, value, j)
                         sumpos = CInt("&H" & value)
 
                         j = j + 4
-                        ReadHex(Top, B, value, j)
+                        ReadHex(InFile, B, value, j)
                         allframes = CLng("&H" & value)
 
                         ' Example: allframes 90000 and sumpos 3000 give sample 30. The progress
@@ -163,44 +163,44 @@ Partial Public Class Listview1
                         del = 8
                         Do While atom <> "stss"
                             j = j + del
-                            GetAtom(Top, B, atom, j, del)
+                            GetAtom(InFile, B, atom, j, del)
                         Loop
 
                         del = 8
                         Do While atom <> "stss"
                             j = j + del
-                            GetAtom(Top, B, atom, j, del)
+                            GetAtom(InFile, B, atom, j, del)
                         Loop
 
                         del = 8
                         Do While atom <> "trak"
                             j = j + del
-                            GetAtom(Top, B, atom, j, del)
+                            GetAtom(InFile, B, atom, j, del)
                         Loop
 
                         del = 8
                         Do While atom <> "tkhd"
                             j = j + del
-                            GetAtom(Top, B, atom, j, del)
+                            GetAtom(InFile, B, atom, j, del)
                         Loop
 
                         del = 8
                         Do While atom <> "mdia"
                             j = j + del
-                            GetAtom(Top, B, atom, j, del)
+                            GetAtom(InFile, B, atom, j, del)
                         Loop
 
                         flepos = j
                         j = j + 12
-                        ReadHex(Top, B, value, j)
+                        ReadHex(InFile, B, value, j)
                         block3 = CLng("&H" & value)
                         ' This skips the first block3 - 1 entries of 8 bytes each. For block3 = 3,
                         ' j moves 4 + 16 = 20 bytes.
                         j = j + 4 + ((block3 - 1) * 8)
-                        ReadHex(Top, B, value, j)
+                        ReadHex(InFile, B, value, j)
                         tframes = CInt("&H" & value)
                         j = j + 4
-                        ReadHex(Top, B, value, j)
+                        ReadHex(InFile, B, value, j)
                         timescale = CInt("&H" & value)
 
                         ' With SetLinkLabel visible, files after index 5 use a fixed 25 instead of
@@ -214,18 +214,18 @@ Partial Public Class Listview1
                         j = flepos
                         Do While atom <> "stbl"
                             j = j + del
-                            GetAtom(Top, B, atom, j, del)
+                            GetAtom(InFile, B, atom, j, del)
                         Loop
 
                         'the "framesizevalue" is the number of entries to skip
                         '*********************************************************************
                         j = j + 12
-                        ReadHex(Top, B, value, j)
+                        ReadHex(InFile, B, value, j)
                         framesizevalue = CInt("&H" & value)
                         ' This skips framesizevalue entries of 4 bytes each, then reads the count
                         ' that follows them.
                         j = j + (framesizevalue * 4)
-                        ReadHex(Top, B, value, j)
+                        ReadHex(InFile, B, value, j)
 
                         keyframes = CLng("&H" & value)
                         ' The count read is one more than the number written as keyframecount.
@@ -235,9 +235,9 @@ Partial Public Class Listview1
                         spf(ad) = keyframes / tpf
 
                         'writes actual number of keyframes in AVCHD file
-                        PrintLine(Bottom, "keyframecount=" & Chr(34) & keyframes)
+                        PrintLine(OutFile, "keyframecount=" & Chr(34) & keyframes)
 
-                        PrintLine(Bottom, "EXIST(FN,""%.ffindex"") ? NOP : " & _
+                        PrintLine(OutFile, "EXIST(FN,""%.ffindex"") ? NOP : " & _
                               Chr(34) & "" & Chr(34) & "(FN " & _
                               " — *.mp4)")
 
@@ -245,18 +245,18 @@ Partial Public Class Listview1
 
                         'prints keyframe text to script
                         If ad > 5 And SetLinkLabel.Visible Then
-                            PrintLine(Bottom, "Keyframes=" & Chr(34) & Chr(34))
+                            PrintLine(OutFile, "Keyframes=" & Chr(34) & Chr(34))
                         Else
                             If SortDescending.Checked Then
-                                PrintLine(Bottom, "Keyframes=" & Chr(34) & Chr(34))
+                                PrintLine(OutFile, "Keyframes=" & Chr(34) & Chr(34))
                             End If
 
                             If SetModeRadio.Checked Then
-                                PrintLine(Bottom, "Keyframes=" & Chr(34) & Chr(34))
+                                PrintLine(OutFile, "Keyframes=" & Chr(34) & Chr(34))
                             End If
 
                             If SortAscending.Checked Then
-                                PrintLine(Bottom, "Keyframes=" & Chr(34) & Chr(34))
+                                PrintLine(OutFile, "Keyframes=" & Chr(34) & Chr(34))
                             End If
                         End If
 
@@ -267,181 +267,181 @@ Partial Public Class Listview1
                         If Not SetLinkLabel.Visible Or ad <= 5 Then
 
                             If OptionNone.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "br" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "br" & Chr(34))
                             End If
 
                             If OptionSelected.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "vr" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "vr" & Chr(34))
                             End If
 
                             If OptionAll.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "bv" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "bv" & Chr(34))
                             End If
 
                             If OptionFavorite.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "er" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "er" & Chr(34))
                             End If
 
                             If OptionRecent.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "wv" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "wv" & Chr(34))
                             End If
 
                             If OptionShared.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "wr" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "wr" & Chr(34))
                             End If
 
                             If OptionArchive.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "bc2" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "bc2" & Chr(34))
                             End If
 
                             If OptionTemp.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "bc" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "bc" & Chr(34))
                             End If
 
                             If OptionRemote.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "vc2" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "vc2" & Chr(34))
                             End If
 
                             If OptionLocal.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "vc" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "vc" & Chr(34))
                             End If
 
                             If OptionCustom.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "ec2" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "ec2" & Chr(34))
                             End If
                         Else
-                            PrintLine(Bottom, "Normalize=" & Chr(34) & "br" & Chr(34))
+                            PrintLine(OutFile, "Normalize=" & Chr(34) & "br" & Chr(34))
                         End If
 
                         If Not SetLinkLabel.Visible Or ad <= 5 Then
                             If FilterThird.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "sr" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "sr" & Chr(34))
                             End If
 
                             If FilterSecond.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "sv" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "sv" & Chr(34))
                             End If
 
                             If FilterFirst.Checked Then
-                                PrintLine(Bottom, "Normalize=" & Chr(34) & "sc" & Chr(34))
+                                PrintLine(OutFile, "Normalize=" & Chr(34) & "sc" & Chr(34))
                             End If
                         Else
-                            PrintLine(Bottom, "Normalize=" & Chr(34) & "sr" & Chr(34))
+                            PrintLine(OutFile, "Normalize=" & Chr(34) & "sr" & Chr(34))
                         End If
 
                         'writes the overscan =off string
-                        PrintLine(Bottom, "Normalize=" & Chr(34) & "o" & Chr(34))
+                        PrintLine(OutFile, "Normalize=" & Chr(34) & "o" & Chr(34))
 
                         ' The output folder and the input's base name form the .mp4 path that the
                         ' progress loop waits for later.
-                        Print(Bottom, Chr(34) & script & "\")
-                        PrintLine(Bottom, Path.GetFileNameWithoutExtension(FileList.Items(ad)))
+                        Print(OutFile, Chr(34) & script & "\")
+                        PrintLine(OutFile, Path.GetFileNameWithoutExtension(FileList.Items(ad)))
 
-                        PrintLine(Bottom, "Videofile=videofile")
+                        PrintLine(OutFile, "Videofile=videofile")
 
-                        PrintLine(Bottom, "FileClose(%f)")
+                        PrintLine(OutFile, "FileClose(%f)")
 
-                        ' The input is closed per file, so Top is free to be opened again for the
+                        ' The input is closed per file, so InFile is free to be opened again for the
                         ' next file.
-                        FileClose(Top)
+                        FileClose(InFile)
 
                     Next 'moving on to next file in list
 
                     'Writes final part of the avsscript to file
-                    PrintLine(Bottom, "FileClose(%f)")
+                    PrintLine(OutFile, "FileClose(%f)")
                     ' The first script is closed before the second is opened under the same file
                     ' number.
-                    Print(Bottom, Chr(34) & SetResultList.Items(0) & Chr(34) & StringLookup.ac(1682746257))
-                    Print(Bottom, Chr(34) & script & StringLookup.ac(1682746345))
-                    Print(Bottom, Chr(34) & FolderList.Items(0) & Chr(34))
+                    Print(OutFile, Chr(34) & SetResultList.Items(0) & Chr(34) & StringLookup.ac(1682746257))
+                    Print(OutFile, Chr(34) & script & StringLookup.ac(1682746345))
+                    Print(OutFile, Chr(34) & FolderList.Items(0) & Chr(34))
 
-                    FileClose(Bottom)
+                    FileClose(OutFile)
                     '****************************************************
 
                     'this next part writes the second script
                     '***************************************************
-                    FileOpen(Bottom, script & "\CHDScript_second.txt", OpenMode.Output)
-                    PrintLine(Bottom, "j=0")
+                    FileOpen(OutFile, script & "\CHDScript_second.txt", OpenMode.Output)
+                    PrintLine(OutFile, "j=0")
 
                     If ViewDetails.Checked Then
-                        PrintLine(Bottom, "#audio=Eval" & _
+                        PrintLine(OutFile, "#audio=Eval" & _
                         Chr(34) & "$f; FrameAndAudioDetailToFile" & Chr(34))
                     End If
 
                     If ViewGrid.Checked Then
-                        Print(Bottom, "audio=Eval" & _
+                        Print(OutFile, "audio=Eval" & _
                         Chr(34) & "$f; stereo detail" & Chr(34) & _
                         " \ Combine additional audio detail with f string")
                         value = HeightSpin.Value
-                        Print(Bottom, value)
-                        Print(Bottom, StringLookup.ac(1682746236))
+                        Print(OutFile, value)
+                        Print(OutFile, StringLookup.ac(1682746236))
                         value = WidthSpin.Value
-                        Print(Bottom, value)
+                        Print(OutFile, value)
                     End If
 
                     If ViewList.Checked Then
-                        Print(Bottom, "audio=Eval" & _
+                        Print(OutFile, "audio=Eval" & _
                         Chr(34) & "$f; quick look" & Chr(34) & _
                         " \ Combine additional audio detail with f string")
                         value = OffsetSpin.Value
-                        Print(Bottom, value)
+                        Print(OutFile, value)
                     End If
 
                     If ModeAlternate.Checked Then
-                        Print(Bottom, StringLookup.ac(1682746192))
+                        Print(OutFile, StringLookup.ac(1682746192))
                         value = LimitSpin.Value
                     End If
 
-                    Print(Bottom, value)
-                    Print(Bottom, StringLookup.ac(1682746040))
+                    Print(OutFile, value)
+                    Print(OutFile, StringLookup.ac(1682746040))
                     value = DepthSpin.Value
-                    Print(Bottom, value)
-                    Print(Bottom, StringLookup.ac(1682745994))
-                    Print(Bottom, StringLookup.ac(1682745986))
+                    Print(OutFile, value)
+                    Print(OutFile, StringLookup.ac(1682745994))
+                    Print(OutFile, StringLookup.ac(1682745986))
 
                     ' Each output path gets a separator after it, and the last one gets a
                     ' different ending.
-                    For fileindex = 0 To tcount
-                        Print(Bottom, Chr(34))
-                        Print(Bottom, script & "\")
-                        Print(Bottom, Path.GetFileNameWithoutExtension(FileList.Items(fileindex)))
-                        Print(Bottom, ".mp4")
-                        If fileindex <> tcount Then
-                            Print(Bottom, StringLookup.ac(1682746111))
+                    For fileindex = 0 To lastindex
+                        Print(OutFile, Chr(34))
+                        Print(OutFile, script & "\")
+                        Print(OutFile, Path.GetFileNameWithoutExtension(FileList.Items(fileindex)))
+                        Print(OutFile, ".mp4")
+                        If fileindex <> lastindex Then
+                            Print(OutFile, StringLookup.ac(1682746111))
                         Else
-                            Print(Bottom, StringLookup.ac(1682746102))
+                            Print(OutFile, StringLookup.ac(1682746102))
                         End If
                     Next
 
                     ' tpf still holds the value from the last file processed.
-                    Print(Bottom, StringLookup.ac(1682746056) & tpf & StringLookup.ac(1682746077))
+                    Print(OutFile, StringLookup.ac(1682746056) & tpf & StringLookup.ac(1682746077))
 
                     If ShowHiddenCheck.Checked Then
-                        Print(Bottom, StringLookup.ac(1682746068))
+                        Print(OutFile, StringLookup.ac(1682746068))
                     End If
 
                     If ReadOnlyCheck.Checked Then
-                        Print(Bottom, StringLookup.ac(1682745894))
+                        Print(OutFile, StringLookup.ac(1682745894))
                     End If
 
-                    Print(Bottom, StringLookup.ac(1682745910))
-                    Print(Bottom, StringLookup.ac(1682745994))
-                    Print(Bottom, StringLookup.ac(1682745886))
+                    Print(OutFile, StringLookup.ac(1682745910))
+                    Print(OutFile, StringLookup.ac(1682745994))
+                    Print(OutFile, StringLookup.ac(1682745886))
 
-                    For fileindex = 0 To tcount
-                        Print(Bottom, Chr(34))
-                        Print(Bottom, script & "\")
-                        Print(Bottom, Path.GetFileNameWithoutExtension(FileList.Items(fileindex)))
-                        Print(Bottom, ".mp4")
-                        If fileindex <> tcount Then
-                            Print(Bottom, StringLookup.ac(1682746111))
+                    For fileindex = 0 To lastindex
+                        Print(OutFile, Chr(34))
+                        Print(OutFile, script & "\")
+                        Print(OutFile, Path.GetFileNameWithoutExtension(FileList.Items(fileindex)))
+                        Print(OutFile, ".mp4")
+                        If fileindex <> lastindex Then
+                            Print(OutFile, StringLookup.ac(1682746111))
                         Else
-                            Print(Bottom, StringLookup.ac(1682746102))
+                            Print(OutFile, StringLookup.ac(1682746102))
                         End If
                     Next
 
-                    Print(Bottom, StringLookup.ac(1682745964))
-                    FileClose(Bottom)
+                    Print(OutFile, StringLookup.ac(1682745964))
+                    FileClose(OutFile)
 
                     SetStatusLabel.Text = "Creating Progress bar"
 
@@ -456,7 +456,7 @@ Partial Public Class Listview1
                     SetLoadProgress.Visible = True
 
                     'adds up the sample count of all files
-                    For xx = 0 To tcount
+                    For xx = 0 To lastindex
                         ' Int drops the fractions. The total is the 100% basis for the first half
                         ' of the bar.
                         progress = progress + Int(sample(xx))
@@ -471,7 +471,7 @@ Partial Public Class Listview1
                     percentdone = 0
                     ' The first half of the bar (0 to 50) follows how much of each output file has
                     ' been written.
-                    For x = 0 To tcount
+                    For x = 0 To lastindex
 
                         avchdfile = script & "\" & _
                                Path.GetFileNameWithoutExtension(FileList.Items(x)) & _
@@ -523,7 +523,7 @@ Partial Public Class Listview1
 
                     'reads the percentage complete from the log file
                     fincheck = False
-                    bytesdonemax = 0
+                    logpercent = 0
 
                     ' The second half of the bar comes from the log. The log is reopened every 2
                     ' seconds and read from the top each time.
@@ -531,27 +531,27 @@ Partial Public Class Listview1
                         Application.DoEvents()
                         StallTime = 2
                         WaitSeconds(StallTime)
-                        FileOpen(Top, script & "\" & tagname, _
+                        FileOpen(InFile, script & "\" & logname, _
                                 OpenMode.Input, OpenAccess.Default, OpenShare.Shared)
 
-                        Do While (Not (EOF(Top)) And Not (fincheck))
+                        Do While (Not (EOF(InFile)) And Not (fincheck))
                             Application.DoEvents()
-                            temp = LineInput(Top)
+                            temp = LineInput(InFile)
                             If Strings.Left(temp, 11) = "Videofile =" Then fincheck = True
                             pos = temp.IndexOf("percent complete")
 
                             If pos <> -1 Then
                                 ' The text before "percent complete" is converted to Byte, so it
                                 ' must be a number from 0 to 255.
-                                bytesdonemax = Strings.Left(temp, pos)
+                                logpercent = Strings.Left(temp, pos)
                                 ' Only values above the best value from the previous pass move the
                                 ' bar, so rereading older lines does not move it back.
-                                If (bytesdonemax > progresscheck) Then
+                                If (logpercent > lastpercent) Then
                                     ' 0 percent maps to 49 and 100 percent maps to 99. The bar is
                                     ' set to 100 after the loops.
-                                    percentdone = 50 * bytesdonemax / 100 + 49
+                                    percentdone = 50 * logpercent / 100 + 49
                                     SetLoadProgress.Value = percentdone
-                                    If bytesdonemax = 100 Then
+                                    If logpercent = 100 Then
                                         SetStatusLabel.Text = "Almost Done"
                                     End If
                                 End If
@@ -559,16 +559,16 @@ Partial Public Class Listview1
                         Loop
 
                         ' this code closes the file at its end or at the finish line
-                        If EOF(Top) Or fincheck Then
-                            FileClose(Top)
-                            progresscheck = bytesdonemax
+                        If EOF(InFile) Or fincheck Then
+                            FileClose(InFile)
+                            lastpercent = logpercent
                         End If
                     Loop
 
                     If SetLogCheck.Checked Then
                         SetStatusLabel.Text = "Deleting Indexes"
 
-                        For q = 0 To tcount
+                        For q = 0 To lastindex
                             ' The .mp4 files in the script folder are deleted permanently and skip
                             ' the recycle bin.
                             My.Computer.FileSystem.DeleteFile(script & "\" _
@@ -643,16 +643,16 @@ Partial Public Class Listview1
                     ' keeps the settings file in the same place across versions.
                     sumpos = mintext.LastIndexOf(Path.DirectorySeparatorChar)
                     summary = Strings.Left(mintext, sumpos)
-                    FileOpen(Bottom, summary & "\EvnoNiaonHomeDefault.txt", _
+                    FileOpen(OutFile, summary & "\EvnoNiaonHomeDefault.txt", _
                              OpenMode.Output, OpenAccess.Write, OpenShare.LockWrite)
 
                     ' One line per box in this fixed order. Whatever loads these values must read
                     ' them in the same order.
-                    PrintLine(Bottom, FolderList.Items(0))
-                    PrintLine(Bottom, SetFileList.Items(0))
-                    PrintLine(Bottom, SetResultList.Items(0))
-                    PrintLine(Bottom, SetProgramList.Items(0))
-                    FileClose(Bottom)
+                    PrintLine(OutFile, FolderList.Items(0))
+                    PrintLine(OutFile, SetFileList.Items(0))
+                    PrintLine(OutFile, SetResultList.Items(0))
+                    PrintLine(OutFile, SetProgramList.Items(0))
+                    FileClose(OutFile)
                 End If
             End If
         Else
